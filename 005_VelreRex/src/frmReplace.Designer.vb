@@ -1,0 +1,16 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmReplace
+    Inherits System.Windows.Forms.Form
+
+    'Windows Form 디자이너에 필요합니다.
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents FieldLabel As System.Windows.Forms.Label
+    Friend WithEvents FindTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ChangeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FindLabel As System.Windows.Forms.Label
+    Friend WithEvents ChangeLabel As System.Windows.Forms.Label
+    Friend WithEvents OkButton As System.Windows.Forms.Button
+    Friend WithEvents CloseButton As System.Windows.Forms.Button
+    Friend WithEvents AllCheckBox As System.Windows.Forms.CheckBox
+End Class
