@@ -6,4 +6,8 @@ Partial Friend Class ItemCollection
     ''' </summary>
     Private tables() As TableDefinition
 
+    Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+        Return New ItemEnumerator(tables)
+    End Function
+
 End Class

@@ -6,4 +6,8 @@ Partial Friend Class RowCollection
     ''' </summary>
     Private rows() As TableDefinition
 
+    Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+        Return New ItemEnumerator(rows)
+    End Function
+
 End Class

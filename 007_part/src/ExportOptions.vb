@@ -1,0 +1,2 @@
+Friend Class ExportOptions
+End Class

@@ -1,0 +1,2 @@
+Friend Class FormatHelper
+End Class

@@ -1,0 +1,2 @@
+Friend Class ItemLookup
+End Class

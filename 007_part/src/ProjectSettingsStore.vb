@@ -1,0 +1,2 @@
+Friend Class ProjectSettingsStore
+End Class

@@ -1,0 +1,2 @@
+Friend Class SettingsRecord
+End Class

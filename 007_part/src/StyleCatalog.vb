@@ -1,0 +1,2 @@
+Friend Class StyleCatalog
+End Class

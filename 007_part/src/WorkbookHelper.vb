@@ -1,0 +1,2 @@
+Friend Class WorkbookHelper
+End Class

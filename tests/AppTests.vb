@@ -1,0 +1,20 @@
+Public Class AppTests
+    <Fact>
+    Public Sub ItemGridFormLaysOutItsDeclaredControls()
+        Using form As New ItemGridForm()
+            Assert.Same(form.MainMenu, form.MainMenuStrip)
+            Assert.Equal({"EditMenu", "ToolMenu"}, form.MainMenu.Items.Cast(Of ToolStripItem).Select(Function(i) i.Name))
+            Assert.Equal(5, form.EditMenu.DropDownItems.Count)
+            Assert.Equal(4, form.ToolMenu.DropDownItems.Count)
+            Assert.Contains(form.MainToolStrip, form.Controls.Cast(Of Control))
+            Assert.Equal(5, form.MainToolStrip.Items.Count)
+            Assert.Contains(form.StatusBar, form.Controls.Cast(Of Control))
+            Assert.Equal(5, form.StatusBar.Items.Count)
+            Assert.Same(form.ItemTree, form.MainSplit.Panel1.Controls(0))
+            Assert.Same(form.ItemGrid, form.MainSplit.Panel2.Controls(0))
+            Assert.Same(form.MainSplit, form.Controls(0))
+            Assert.Same(form.GridMenu, form.ItemGrid.ContextMenuStrip)
+            Assert.Equal({"GridAddItemMenu", "GridSeparator1", "GridDeleteItemMenu"}, form.GridMenu.Items.Cast(Of ToolStripItem).Select(Function(i) i.Name))
+        End Using
+    End Sub
+End Class
