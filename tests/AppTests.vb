@@ -17,4 +17,18 @@ Public Class AppTests
             Assert.Equal({"GridAddItemMenu", "GridSeparator1", "GridDeleteItemMenu"}, form.GridMenu.Items.Cast(Of ToolStripItem).Select(Function(i) i.Name))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ItemEnumeratorStartsBeforeTheFirstItemAndResets()
+        Dim items = {New TableDefinition("a"), New TableDefinition("b")}
+        Dim enumerator As New ItemEnumerator(items)
+        For pass = 1 To 2
+            Assert.True(enumerator.MoveNext())
+            Assert.Same(items(0), enumerator.Current)
+            Assert.True(enumerator.MoveNext())
+            Assert.Same(items(1), enumerator.Current)
+            Assert.False(enumerator.MoveNext())
+            enumerator.Reset()
+        Next
+    End Sub
 End Class
