@@ -12,6 +12,10 @@ Partial Friend Class ExpressionList
 
     ' ** instance members
     Private _items As Object
+
+    Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+        Return CType(_items, IEnumerable).GetEnumerator()
+    End Function
 #End Region
 
 End Class

@@ -32,6 +32,14 @@ Partial Public Class cData_SanSum
         ''' Case-insensitive, so codes that differ only in letter case compare as equal.
         ''' </summary>
         Private _comparer As System.Collections.CaseInsensitiveComparer
+
+        Public Sub New()
+            _comparer = New System.Collections.CaseInsensitiveComparer()
+        End Sub
+
+        Public Function Compare(ByVal x As San, ByVal y As San) As Integer Implements IComparer(Of San).Compare
+            Return _comparer.Compare(x.Code, y.Code)
+        End Function
     End Class
 
     Private Class SanRow
