@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Runtime.InteropServices
 Imports Microsoft.VisualBasic.ApplicationServices
 
 Public Class VelreRexTests
@@ -15,7 +16,15 @@ Public Class VelreRexTests
             For Each grid In {form.grdClass, form.grdList, form.grdFormula}
                 Assert.Same(form, grid.FindForm())
             Next
+            Assert.Same(form.spc2.Panel2, form.grdFormula.Parent)
+            Assert.Same(form.cmsFormula, form.grdFormula.ContextMenuStrip)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub LogFontHasTheNativeLayout()
+        Assert.Equal(28, CInt(Marshal.OffsetOf(GetType(VelreRex.NativeMethods.LogFont), "LFFACENAME")))
+        Assert.Equal(60, Marshal.SizeOf(GetType(VelreRex.NativeMethods.LogFont)))
     End Sub
 
     <Fact>

@@ -436,15 +436,15 @@ Module NativeMethods
         Dim LFESCAPEMENT As Int32
         Dim LFORIENTATION As Int32
         Dim LFWEIGTH As Int32
-        Dim LFITALIC As Int32
-        Dim LFUNDERLINE As Int32
-        Dim LFSTRIKEOUT As Int32
-        Dim LFCHARSET As Int32
-        Dim LFOUTPRECISION As Int32
-        Dim LFCLIPPRECISION As Int32
-        Dim LFQUALITY As Int32
-        Dim LFPITCHANDFAMILY As Int32
-        Dim LFFACENAME() As Byte
+        Dim LFITALIC As Byte
+        Dim LFUNDERLINE As Byte
+        Dim LFSTRIKEOUT As Byte
+        Dim LFCHARSET As Byte
+        Dim LFOUTPRECISION As Byte
+        Dim LFCLIPPRECISION As Byte
+        Dim LFQUALITY As Byte
+        Dim LFPITCHANDFAMILY As Byte
+        <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=32)> Dim LFFACENAME() As Byte
     End Structure
 
     ''' <summary>

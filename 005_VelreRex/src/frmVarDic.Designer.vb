@@ -1269,10 +1269,6 @@ Partial Public Class frmVarDic
         Me.spcMenu.Name = "spcMenu"
         Me.spcMenu.Orientation = System.Windows.Forms.Orientation.Horizontal
         '
-        'spcMenu.Panel1
-        '
-        Me.spcMenu.Panel1.Controls.Add(Me.grdFormula)
-        '
         'spcMenu.Panel2
         '
         Me.spcMenu.Panel2.Controls.Add(Me.ss)
@@ -1282,7 +1278,7 @@ Partial Public Class frmVarDic
         '
         'grdFormula
         '
-        Me.grdFormula.ContextMenuStrip = Me.cmsClass
+        Me.grdFormula.ContextMenuStrip = Me.cmsFormula
         Me.grdFormula.DefaultRow = "1"
         Me.grdFormula.Dock = System.Windows.Forms.DockStyle.Fill
         Me.grdFormula.Location = New System.Drawing.Point(0, 0)

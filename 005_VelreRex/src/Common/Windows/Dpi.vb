@@ -11,9 +11,10 @@ Namespace Common.Windows
                 If mScale = 0D Then
                     Try
                         SetProcessDPIAware()
-                        Dim graphics = (New Label).CreateGraphics
-                        ' DpiX 144 gives 1.5, and 96 gives 1.
-                        mScale = graphics.DpiX / 96
+                        Using label As New Label, graphics = label.CreateGraphics
+                            ' DpiX 144 gives 1.5, and 96 gives 1.
+                            mScale = graphics.DpiX / 96
+                        End Using
                     Catch
                         ' Any failure falls back to 1, meaning no scaling.
                         mScale = 1
