@@ -19,6 +19,12 @@ Public Class AppTests
     End Sub
 
     <Fact>
+    Public Sub OsVersionInfoHasTheWideNativeSize()
+        Dim versionInfo = GetType(NativeVersionApi).GetNestedType("OsVersionInfo", Reflection.BindingFlags.NonPublic)
+        Assert.Equal(284, Runtime.InteropServices.Marshal.SizeOf(versionInfo))
+    End Sub
+
+    <Fact>
     Public Sub ItemEnumeratorStartsBeforeTheFirstItemAndResets()
         Dim items = {New TableDefinition("a"), New TableDefinition("b")}
         Dim enumerator As New ItemEnumerator(items)

@@ -6,6 +6,7 @@ Friend Class NativeVersionApi
     ''' </summary>
     Private Declare Function GetOsVersion Lib "ntdll" Alias "RtlGetVersion" (ByRef versionInfo As OsVersionInfo) As Integer
 
+    <System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential, CharSet:=System.Runtime.InteropServices.CharSet.Unicode)>
     Private Structure OsVersionInfo
 
         ' OSVERSIONINFOEX 처럼 Public로 선언하면, 오류스러우므로...
