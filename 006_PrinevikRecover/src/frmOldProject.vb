@@ -44,6 +44,7 @@ Public Class frmOldProject
         Else
             GetOpenFile = OFDlg.FileName
         End If
+        OFDlg.Dispose()
     End Function
 
     Private Sub txtFile_TextChanged(ByVal sender As Object, ByVal e As EventArgs) _

@@ -28,7 +28,7 @@ Namespace Common.Data
         Public Shared Function Achive(ByVal DaoEngine As DAO.DBEngine, ByVal File As String, ByVal PassWord As String) As Boolean
             Dim TempFile As String = Common.Io.File.NewWritableFile(File)
             Try
-                DaoEngine.CompactDatabase(File, TempFile, ";LANGID=0x0412;CP=949;COUNTRY=0" & PassWord, Missing.Value, PassWord)
+                DaoEngine.CompactDatabase(File, TempFile, ";LANGID=0x0412;CP=949;COUNTRY=0;pwd=" & PassWord, Missing.Value, ";pwd=" & PassWord)
                 Try
                     System.IO.File.Delete(File)
                     System.IO.File.Move(TempFile, File)
