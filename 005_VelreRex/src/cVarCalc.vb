@@ -3,7 +3,7 @@ Public Class cVarCalc
     ''' <summary>
     ''' Error text used for circular references, in place of a result.
     ''' </summary>
-    Private Const GAZZ_CircularReference As String = "오류!(순환참조)"
+    Private Const ERR_CircularReference As String = "오류!(순환참조)"
     Private Const MACRO_ERRORCOLOR As Integer = 4
 
     Private Const VARSEP As String = ":"
