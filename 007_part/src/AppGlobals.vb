@@ -5,14 +5,14 @@
 Class AppGlobals
 
     Public Shared ProjectSettings As ProjectSettingsStore
-    Public Shared Report As BackupTaskSettings
+    Public Shared BackupTask As BackupTaskSettings
     Public Shared Workbook As WorkbookHelper
     Public Shared Formatter As FormatHelper
     Public Shared Export As ExportOptions
     Public Shared Lookup As ItemLookup
-    Public Shared Prices As MessageStrings
+    Public Shared Messages As MessageStrings
     Public Shared ExcelConfig As ExcelConstants
-    Public Shared Sheets As DateFormats
+    Public Shared Dates As DateFormats
     Public Shared Styles As StyleCatalog
 
     Public Shared ConnectionString As String
