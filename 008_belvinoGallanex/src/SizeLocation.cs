@@ -1,11 +1,4 @@
 using System;
-using System.Drawing;
-using System.Timers;
-using System.Collections.Concurrent;
-using System.Runtime.CompilerServices;
-using System.Xml.Serialization;
-using System.Net.Sockets;
-using System.IO.Compression;
 
 namespace belvino.Gallanex
 {

@@ -1,11 +1,6 @@
 using System.IO;
-using System.Timers;
-using System.Collections.Concurrent;
 using System.Xml;
-using System.Runtime.CompilerServices;
 using System.Xml.Serialization;
-using System.Net.Sockets;
-using System.IO.Compression;
 
 namespace belvino.Gallanex.fe23Utilities
 {
