@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports DAO
-Imports PrinevikRecover.Common.Io
 
 Namespace Common.Data
     Public Class Mdb

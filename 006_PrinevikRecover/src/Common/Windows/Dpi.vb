@@ -1,8 +1,6 @@
 Imports System.Drawing
 Imports System.Runtime.InteropServices
 Imports System.Windows.Forms
-Imports System.Drawing.Drawing2D
-Imports PrinevikRecover.Common.Io
 
 Namespace Common.Windows
     Public Class Dpi
@@ -38,12 +36,9 @@ Namespace Common.Windows
         End Sub
 
         Private Shared Function GetDpiScale() As Decimal
-            Dim p As Decimal
             Using g As Drawing.Graphics = Drawing.Graphics.FromHwnd(IntPtr.Zero)
                 ' Screen DPI over the 96 baseline, so 144 gives 1.5.
-                p = (g.DpiY / 96)
-
-                Return p
+                Return g.DpiY / 96
             End Using
         End Function
 
