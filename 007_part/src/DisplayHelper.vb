@@ -7,17 +7,17 @@ Class DisplayHelper
     Public Shared ReadOnly Property Scale() As Decimal
         Get
             ' Computed once per process. For example, 144 DPI gives 1.5.
-            If DisplayHelper._scale > 0 Then
-                Return DisplayHelper._scale
+            If _scale > 0 Then
+                Return _scale
             Else
                 ' Preset so that a failure below leaves later calls at 1.
-                DisplayHelper._scale = 1
+                _scale = 1
                 ' Must come before measuring, or DpiX reports 96 on scaled screens.
-                DisplayHelper.SetProcessDpiAware()
+                SetProcessDpiAware()
                 Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromHwnd(IntPtr.Zero)
-                    DisplayHelper._scale = g.DpiX / 96
+                    _scale = g.DpiX / 96
                 End Using
-                Return DisplayHelper._scale
+                Return _scale
             End If
         End Get
     End Property
